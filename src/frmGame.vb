@@ -132,6 +132,8 @@ Private Shared Function mciSendString _
 
     Public Sub Start()
         lblHintLetter.Visible = GS.HintSpecified
+        lblMainLetter.Font = My.Settings.Config_Font
+        lblHintLetter.Font = New Font(My.Settings.Config_Font.FontFamily, lblHintLetter.Font.Size)
         ' Equal min and max sizes let the dialog change only the face, not the size.
         FontDialog1.MinSize = lblMainLetter.Font.Size
         FontDialog1.MaxSize = lblMainLetter.Font.Size
@@ -159,9 +161,9 @@ Private Shared Function mciSendString _
         Dim min As Integer = _startCounter \ 600
         Dim sec As Integer = (_startCounter Mod 600) \ 10
         Dim ten As Integer = _startCounter Mod 10
-        lblErapsedTime.Text = String.Format("{0:00}:{1:00}.{2:00}", min, sec, ten)
+        lblErapsedTime.Text = String.Format("{0:00}:{1:00}.{2:0}", min, sec, ten)
         ' Timer1 keeps the default 100 ms interval, so one tick is a tenth of a second: 754 ticks
-        ' show as "01:15.04".
+        ' show as "01:15.4".
         If lblErapsedTime.Text = "99:99.99" Then
             Timer1.Enabled = False
         End If

@@ -118,6 +118,8 @@ Public Class frmStart
         ' GameMode is stored as "0" for the ordered mode and "1" for the shuffled mode.
         ' LoadSettings reads any value other than "0" as shuffled.
         My.Settings.GameMode = IIf(rdoDisplay_Seq.Checked = True, "0", "1").ToString
+        My.Settings.ShowHintLetter = IIf(chkShowHint.Checked = True, "1", "0").ToString
+        My.Settings.TimeAttack = IIf(chkTimeAttack.Checked = True, "1", "0").ToString
         My.Settings.AlphaU = IIf(chkAlphaU.Checked = True, "1", "0").ToString
         My.Settings.AlphaU_1 = IIf(chkAlphaU_1.Checked = True, "1", "0").ToString
         My.Settings.AlphaU_2 = IIf(chkAlphaU_2.Checked = True, "1", "0").ToString
