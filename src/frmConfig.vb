@@ -59,11 +59,12 @@ Public Class frmConfig
     '----
     Private Sub btnSEOkSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSEOkSelect.Click
         OpenFileDialog1.FileName = System.IO.Path.GetFileName(txtSEOk.Text)
-        OpenFileDialog1.InitialDirectory = System.IO.Path.GetDirectoryName(txtSEOk.Text)
+        If txtSEOk.Text.Trim() <> String.Empty Then OpenFileDialog1.InitialDirectory = System.IO.Path.GetDirectoryName(txtSEOk.Text)
 
-        ' Paths starting with "." are relative to the application, so the dialog opens the se
-        ' folder under the executable rather than the current directory.
-        If txtSEOk.Text.StartsWith(".") = True Then
+        ' Paths starting with "." are relative to the application, and an empty box names no
+        ' folder, so the dialog opens the se folder under the executable rather than the current
+        ' directory.
+        If txtSEOk.Text.StartsWith(".") = True OrElse txtSEOk.Text.Trim() = String.Empty Then
             OpenFileDialog1.InitialDirectory = My.Application.Info.DirectoryPath & "\se"
         Else
             OpenFileDialog1.InitialDirectory = System.IO.Path.GetDirectoryName(txtSEOk.Text)
@@ -81,9 +82,9 @@ Public Class frmConfig
     '----
     Private Sub btnSEClearSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSEClearSelect.Click
         OpenFileDialog1.FileName = System.IO.Path.GetFileName(txtSEClear.Text)
-        OpenFileDialog1.InitialDirectory = System.IO.Path.GetDirectoryName(txtSEClear.Text)
+        If txtSEClear.Text.Trim() <> String.Empty Then OpenFileDialog1.InitialDirectory = System.IO.Path.GetDirectoryName(txtSEClear.Text)
 
-        If txtSEClear.Text.StartsWith(".") = True Then
+        If txtSEClear.Text.StartsWith(".") = True OrElse txtSEClear.Text.Trim() = String.Empty Then
             OpenFileDialog1.InitialDirectory = My.Application.Info.DirectoryPath & "\se"
         Else
             OpenFileDialog1.InitialDirectory = System.IO.Path.GetDirectoryName(txtSEClear.Text)

@@ -164,7 +164,7 @@ Private Shared Function mciSendString _
         lblErapsedTime.Text = String.Format("{0:00}:{1:00}.{2:0}", min, sec, ten)
         ' Timer1 keeps the default 100 ms interval, so one tick is a tenth of a second: 754 ticks
         ' show as "01:15.4".
-        If lblErapsedTime.Text = "99:99.99" Then
+        If lblErapsedTime.Text = "99:59.9" Then
             Timer1.Enabled = False
         End If
     End Sub

@@ -35,6 +35,20 @@ Public Class ConfigTests
     End Sub
 
     <Fact>
+    Public Sub BrowsingFromAnEmptyBoxOpensTheSeFolder()
+        ResetSettings()
+        Using f As New frmConfig()
+            f.Show()
+            For Each pair In {Tuple.Create(f.txtSEOk, f.btnSEOkSelect), Tuple.Create(f.txtSEClear, f.btnSEClearSelect)}
+                pair.Item1.Text = ""
+                Assert.Single(WhileOpen(Sub() pair.Item2.PerformClick(), Sub(d) d.Close()))
+                Assert.EndsWith("\se", f.OpenFileDialog1.InitialDirectory)
+                Assert.Equal("", pair.Item1.Text)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub OkSavesTheBoxesAndTheNextGameUsesTheNewPictures()
         ResetSettings()
         Dim folder As String = PictureFolder("b1.png", "b2.png")
