@@ -42,12 +42,12 @@ Public Class frmConfig
 
         ' Minimum and Maximum are set before Value because a value outside 1 to 30 throws
         ' ArgumentOutOfRangeException.
-        numClearWait.Minimum = 1
-        numClearWait.Maximum = 30
-        numClearWait.Value = 10
+        numClearWait.Minimum = Util.WAIT_MIN
+        numClearWait.Maximum = Util.WAIT_MAX
+        numClearWait.Value = Util.WAIT_DEFAULT
 
         ' A stored wait outside 1 to 30 throws here as well.
-        numClearWait.Value = CType(Util.GetConfigValue_WaitAfterClear(True, False), Decimal)
+        numClearWait.Value = Util.GetConfigValue_WaitAfterClear(True, False)
 
         txtConfigPath.Text = System.Configuration.ConfigurationManager.OpenExeConfiguration(System.Configuration.ConfigurationUserLevel.PerUserRoamingAndLocal).FilePath
 
