@@ -18,7 +18,7 @@ Private Shared Function mciSendString _
 
     Private _bFirst As Boolean = True
     Private _startCounter As Integer = 0
-    Private Sub Form1_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub frmGame_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         ' Activated fires each time the form regains focus; setup and the first letter must happen
         ' only once.
         If _bFirst Then
@@ -38,7 +38,7 @@ Private Shared Function mciSendString _
         End If
     End Sub
 
-    Private Sub Form1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub frmGame_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         ' Both sides are upper-cased so letter case is ignored.
         Dim key As String = e.KeyChar.ToString().ToUpper()
         If key = _type Then
@@ -69,7 +69,7 @@ Private Shared Function mciSendString _
         mciSendString("close clear", Nothing, 0, IntPtr.Zero)
     End Sub
 
-    Private Sub Form1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmGame_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.Control AndAlso e.Shift Then
             Select Case e.KeyCode
                 Case Keys.F

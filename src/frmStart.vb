@@ -208,7 +208,7 @@ Public Class frmStart
     End Sub
 
 
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmStart_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         _alphaUs.AddRange(New CheckBox() {chkAlphaU_1, chkAlphaU_2, chkAlphaU_3, chkAlphaU_4})
         _alphaLs.AddRange(New CheckBox() {chkAlphaL_1, chkAlphaL_2, chkAlphaL_3, chkAlphaL_4})
         _numeric.AddRange(New CheckBox() {chk123_1, chk123_2})
