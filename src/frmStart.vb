@@ -73,7 +73,7 @@ Public Class frmStart
                 If chk.Checked Then
                     ' For katakana rows the second argument is the same row in hiragana, for
                     ' example "ア イ" gives "あ い".
-                    gs.Append(chk.Text, StrConv(chk.Text, VbStrConv.Hiragana, ), _dicKata(chk))
+                    gs.Append(chk.Text, StrConv(chk.Text, VbStrConv.Hiragana), _dicKata(chk))
                 End If
 
             Next
