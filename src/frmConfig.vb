@@ -59,7 +59,6 @@ Public Class frmConfig
     '----
     Private Sub btnSEOkSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSEOkSelect.Click
         OpenFileDialog1.FileName = System.IO.Path.GetFileName(txtSEOk.Text)
-        If txtSEOk.Text.Trim() <> String.Empty Then OpenFileDialog1.InitialDirectory = System.IO.Path.GetDirectoryName(txtSEOk.Text)
 
         ' Paths starting with "." are relative to the application, and an empty box names no
         ' folder, so the dialog opens the se folder under the executable rather than the current
@@ -82,7 +81,6 @@ Public Class frmConfig
     '----
     Private Sub btnSEClearSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSEClearSelect.Click
         OpenFileDialog1.FileName = System.IO.Path.GetFileName(txtSEClear.Text)
-        If txtSEClear.Text.Trim() <> String.Empty Then OpenFileDialog1.InitialDirectory = System.IO.Path.GetDirectoryName(txtSEClear.Text)
 
         If txtSEClear.Text.StartsWith(".") = True OrElse txtSEClear.Text.Trim() = String.Empty Then
             OpenFileDialog1.InitialDirectory = My.Application.Info.DirectoryPath & "\se"
